@@ -1,0 +1,133 @@
+namespace notepad
+{
+	public partial class Form1
+	{
+		private void MenuStrip1_ItemClicked(object sender, global::System.Windows.Forms.ToolStripItemClickedEventArgs e)
+		{
+		}
+
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining | global::System.Runtime.CompilerServices.MethodImplOptions.NoOptimization)]
+		private void ExitToolStripMenuItem_Click(object sender, global::System.EventArgs e)
+		{
+			global::Microsoft.VisualBasic.CompilerServices.ProjectData.EndApp();
+		}
+
+		private void TextColorToolStripMenuItem_Click(object sender, global::System.EventArgs e)
+		{
+			if (this.ColorDialog1.ShowDialog() == global::System.Windows.Forms.DialogResult.OK)
+			{
+				this.rt1.ForeColor = this.ColorDialog1.Color;
+			}
+		}
+
+		private void BackgroundColorToolStripMenuItem_Click(object sender, global::System.EventArgs e)
+		{
+			if (this.ColorDialog1.ShowDialog() == global::System.Windows.Forms.DialogResult.OK)
+			{
+				this.rt1.BackColor = this.ColorDialog1.Color;
+			}
+		}
+
+		private void FontToolStripMenuItem_Click(object sender, global::System.EventArgs e)
+		{
+			if (this.FontDialog1.ShowDialog() == global::System.Windows.Forms.DialogResult.OK)
+			{
+				this.rt1.Font = this.FontDialog1.Font;
+			}
+		}
+
+		private void UndoToolStripMenuItem_Click(object sender, global::System.EventArgs e)
+		{
+			this.rt1.Undo();
+		}
+
+		private void CopyToolStripMenuItem_Click(object sender, global::System.EventArgs e)
+		{
+			this.rt1.Copy();
+			this.PastToolStripMenuItem.Enabled = true;
+		}
+
+		private void Form1_Load(object sender, global::System.EventArgs e)
+		{
+			this.PastToolStripMenuItem.Enabled = false;
+		}
+
+		private void PastToolStripMenuItem_Click(object sender, global::System.EventArgs e)
+		{
+			this.rt1.Paste();
+		}
+
+		private void NewToolStripMenuItem_Click(object sender, global::System.EventArgs e)
+		{
+			global::Microsoft.VisualBasic.MsgBoxResult num = global::Microsoft.VisualBasic.Interaction.MsgBox((object)"do you want save", global::Microsoft.VisualBasic.MsgBoxStyle.YesNo, (object)null);
+			if (num == global::Microsoft.VisualBasic.MsgBoxResult.No)
+			{
+				this.rt1.Text = "";
+			}
+			if (num == global::Microsoft.VisualBasic.MsgBoxResult.Yes)
+			{
+				this.SaveAsToolStripMenuItem_Click(sender, e);
+			}
+		}
+
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining | global::System.Runtime.CompilerServices.MethodImplOptions.NoOptimization)]
+		private void OpenToolStripMenuItem_Click(object sender, global::System.EventArgs e)
+		{
+			int[] array = new int[1];
+			string text = "";
+			this.OpenFileDialog1.Filter = "textfiles(*.txt)|*.txt";
+			if (this.OpenFileDialog1.ShowDialog() == global::System.Windows.Forms.DialogResult.OK && global::Microsoft.VisualBasic.CompilerServices.Operators.CompareString(this.OpenFileDialog1.FileName, "", false) != 0)
+			{
+				try
+				{
+					global::Microsoft.VisualBasic.FileSystem.FileOpen(1, this.OpenFileDialog1.FileName, global::Microsoft.VisualBasic.OpenMode.Input, global::Microsoft.VisualBasic.OpenAccess.Default, global::Microsoft.VisualBasic.OpenShare.Default, -1);
+					while (!global::Microsoft.VisualBasic.FileSystem.EOF(1))
+					{
+						text = text + global::Microsoft.VisualBasic.FileSystem.LineInput(1) + "\r\n";
+					}
+					this.rt1.Text = text;
+				}
+				catch (global::System.Exception)
+				{
+				}
+				finally
+				{
+					array[0] = 1;
+					global::Microsoft.VisualBasic.FileSystem.FileClose(array);
+				}
+			}
+		}
+
+		private void AboutToolStripMenuItem_Click(object sender, global::System.EventArgs e)
+		{
+			notepad.My.MyProject.Forms.Form2.ShowDialog();
+		}
+
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining | global::System.Runtime.CompilerServices.MethodImplOptions.NoOptimization)]
+		private void SaveAsToolStripMenuItem_Click(object sender, global::System.EventArgs e)
+		{
+			int[] array = new int[1];
+			try
+			{
+				try
+				{
+					this.SaveFileDialog1.Filter = "textfiles(*.txt)|*.txt";
+					if (this.SaveFileDialog1.ShowDialog() == global::System.Windows.Forms.DialogResult.OK && global::Microsoft.VisualBasic.CompilerServices.Operators.CompareString(this.SaveFileDialog1.FileName, "", false) != 0)
+					{
+						global::Microsoft.VisualBasic.FileSystem.FileOpen(1, this.SaveFileDialog1.FileName, global::Microsoft.VisualBasic.OpenMode.Output, global::Microsoft.VisualBasic.OpenAccess.Default, global::Microsoft.VisualBasic.OpenShare.Default, -1);
+						global::Microsoft.VisualBasic.FileSystem.PrintLine(1, new object[] { this.rt1.Text });
+					}
+				}
+				catch (global::System.Exception ex)
+				{
+					global::Microsoft.VisualBasic.Interaction.MsgBox(ex.Message, global::Microsoft.VisualBasic.MsgBoxStyle.OkOnly, (object)null);
+				}
+			}
+			finally
+			{
+				array[0] = 1;
+				global::Microsoft.VisualBasic.FileSystem.FileClose(array);
+			}
+		}
+	}
+}
