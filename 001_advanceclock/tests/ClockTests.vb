@@ -64,6 +64,7 @@ Public Class ClockTests
     <Fact>
     Public Sub Alarm_rings_at_the_time_typed_with_snooze_focused()
         Dim at = Later(2)
+        clock.Timer1.Interval = 100
         Answer(clock.AlarmToolStripMenuItem, at)
         Assert.Equal("", Global.advance_clock.My.MyProject.Forms.Form2.t2.Text)
         Assert.True(WaitFor(Function() clock.b2.Visible, 4))
