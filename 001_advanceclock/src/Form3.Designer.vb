@@ -43,7 +43,7 @@ Partial Class Form3
         Me.b1.Text = "OK"
         Me.b1.UseVisualStyleBackColor = True
         '
-        'Form2
+        'Form3
         '
         Me.AcceptButton = Me.b1
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)

@@ -98,9 +98,9 @@ Public Class ClockTests
 
     <Fact>
     Public Sub Timer_rings_the_minutes_typed_after_OK()
-        Dim before = Now.AddMinutes(1).ToString("HH:mm:ss", Globalization.CultureInfo.InvariantCulture)
+        Dim before = Later(60)
         Answer(clock.TimerToolStripMenuItem, "1")
-        Dim after = Now.AddMinutes(1).ToString("HH:mm:ss", Globalization.CultureInfo.InvariantCulture)
+        Dim after = Later(60)
         Assert.Contains(clock.a, {before, after})
         Assert.Equal("", Global.advance_clock.My.MyProject.Forms.Form3.t3.Text)
     End Sub
