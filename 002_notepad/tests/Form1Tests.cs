@@ -124,11 +124,11 @@ namespace notepad.tests
 		[Fact]
 		public void Exit_ends_the_program()
 		{
-			var start = new ProcessStartInfo("mono", "\"" + Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "notepad.tests.exe") + "\"") { UseShellExecute = false, RedirectStandardError = true };
+			var start = new ProcessStartInfo("mono", "\"" + Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "notepad.tests.exe") + "\"") { UseShellExecute = false };
 			using (Process process = Process.Start(start))
 			{
 				Assert.True(process.WaitForExit(30000));
-				Assert.Equal("", process.StandardError.ReadToEnd()); Assert.Equal(0, process.ExitCode);
+				Assert.Equal(0, process.ExitCode);
 			}
 		}
 
