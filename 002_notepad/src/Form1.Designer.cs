@@ -66,7 +66,12 @@ namespace notepad
 			}
 			if (num == global::Microsoft.VisualBasic.MsgBoxResult.Yes)
 			{
+				this.rt1.Modified = true;
 				this.SaveAsToolStripMenuItem_Click(sender, e);
+				if (!this.rt1.Modified)
+				{
+					this.rt1.Text = "";
+				}
 			}
 		}
 
@@ -87,8 +92,9 @@ namespace notepad
 					}
 					this.rt1.Text = text;
 				}
-				catch (global::System.Exception)
+				catch (global::System.Exception ex)
 				{
+					global::Microsoft.VisualBasic.Interaction.MsgBox(ex.Message, global::Microsoft.VisualBasic.MsgBoxStyle.OkOnly, (object)null);
 				}
 				finally
 				{
@@ -116,6 +122,7 @@ namespace notepad
 					{
 						global::Microsoft.VisualBasic.FileSystem.FileOpen(1, this.SaveFileDialog1.FileName, global::Microsoft.VisualBasic.OpenMode.Output, global::Microsoft.VisualBasic.OpenAccess.Default, global::Microsoft.VisualBasic.OpenShare.Default, -1);
 						global::Microsoft.VisualBasic.FileSystem.PrintLine(1, new object[] { this.rt1.Text });
+						this.rt1.Modified = false;
 					}
 				}
 				catch (global::System.Exception ex)

@@ -40,11 +40,16 @@ namespace notepad.tests
 		}
 
 		[Fact]
-		public void New_asks_to_save_and_No_clears_while_Yes_goes_on_to_save_as()
+		public void New_asks_to_save_and_No_clears_while_Yes_clears_only_once_saved()
 		{
 			this.form.rt1.Text = "draft";
 			Assert.Equal(new[] { "notepad", "Save As" }, this.Click(this.form.NewToolStripMenuItem, ("Yes", null), ("Cancel", null)).Seen);
 			Assert.Equal("draft", this.form.rt1.Text);
+			string file = Path.Combine(this.folder, "d.txt");
+			this.Click(this.form.NewToolStripMenuItem, ("Yes", null), ("Save", file));
+			Assert.Equal("draft", File.ReadAllText(file).TrimEnd());
+			Assert.Equal("", this.form.rt1.Text);
+			this.form.rt1.Text = "draft";
 			this.Click(this.form.NewToolStripMenuItem, ("No", null));
 			Assert.Equal("", this.form.rt1.Text);
 		}
