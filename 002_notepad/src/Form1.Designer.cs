@@ -32,8 +32,8 @@ namespace notepad
 		private global::System.Windows.Forms.ToolStripMenuItem _UndoToolStripMenuItem;
 		[global::System.Runtime.CompilerServices.AccessedThroughProperty("CopyToolStripMenuItem")]
 		private global::System.Windows.Forms.ToolStripMenuItem _CopyToolStripMenuItem;
-		[global::System.Runtime.CompilerServices.AccessedThroughProperty("PastToolStripMenuItem")]
-		private global::System.Windows.Forms.ToolStripMenuItem _PastToolStripMenuItem;
+		[global::System.Runtime.CompilerServices.AccessedThroughProperty("PasteToolStripMenuItem")]
+		private global::System.Windows.Forms.ToolStripMenuItem _PasteToolStripMenuItem;
 		[global::System.Runtime.CompilerServices.AccessedThroughProperty("FormatToolStripMenuItem")]
 		private global::System.Windows.Forms.ToolStripMenuItem _FormatToolStripMenuItem;
 		[global::System.Runtime.CompilerServices.AccessedThroughProperty("TextColorToolStripMenuItem")]
@@ -102,7 +102,7 @@ namespace notepad
 			this.EditToolStripMenuItem = new global::System.Windows.Forms.ToolStripMenuItem();
 			this.UndoToolStripMenuItem = new global::System.Windows.Forms.ToolStripMenuItem();
 			this.CopyToolStripMenuItem = new global::System.Windows.Forms.ToolStripMenuItem();
-			this.PastToolStripMenuItem = new global::System.Windows.Forms.ToolStripMenuItem();
+			this.PasteToolStripMenuItem = new global::System.Windows.Forms.ToolStripMenuItem();
 			this.FormatToolStripMenuItem = new global::System.Windows.Forms.ToolStripMenuItem();
 			this.TextColorToolStripMenuItem = new global::System.Windows.Forms.ToolStripMenuItem();
 			this.BackgroundColorToolStripMenuItem = new global::System.Windows.Forms.ToolStripMenuItem();
@@ -153,7 +153,7 @@ namespace notepad
 			this.EditToolStripMenuItem.DropDownItems.AddRange(new global::System.Windows.Forms.ToolStripItem[] {
 			this.UndoToolStripMenuItem,
 			this.CopyToolStripMenuItem,
-			this.PastToolStripMenuItem});
+			this.PasteToolStripMenuItem});
 			this.EditToolStripMenuItem.Name = "EditToolStripMenuItem";
 			this.EditToolStripMenuItem.Size = new global::System.Drawing.Size(39, 20);
 			this.EditToolStripMenuItem.Text = "Edit";
@@ -163,9 +163,9 @@ namespace notepad
 			this.CopyToolStripMenuItem.Name = "CopyToolStripMenuItem";
 			this.CopyToolStripMenuItem.Size = new global::System.Drawing.Size(152, 22);
 			this.CopyToolStripMenuItem.Text = "copy";
-			this.PastToolStripMenuItem.Name = "PastToolStripMenuItem";
-			this.PastToolStripMenuItem.Size = new global::System.Drawing.Size(152, 22);
-			this.PastToolStripMenuItem.Text = "paste";
+			this.PasteToolStripMenuItem.Name = "PasteToolStripMenuItem";
+			this.PasteToolStripMenuItem.Size = new global::System.Drawing.Size(152, 22);
+			this.PasteToolStripMenuItem.Text = "paste";
 			this.FormatToolStripMenuItem.DropDownItems.AddRange(new global::System.Windows.Forms.ToolStripItem[] {
 			this.TextColorToolStripMenuItem,
 			this.BackgroundColorToolStripMenuItem,
@@ -438,30 +438,26 @@ namespace notepad
 			}
 		}
 
-		/// <summary>
-		/// The name is Past, not Paste, and the designer code and the handler name both use this
-		/// exact spelling. Renaming it means changing all three places together.
-		/// </summary>
-		internal virtual global::System.Windows.Forms.ToolStripMenuItem PastToolStripMenuItem
+		internal virtual global::System.Windows.Forms.ToolStripMenuItem PasteToolStripMenuItem
 		{
 			[global::System.Diagnostics.DebuggerNonUserCode()]
 			get
 			{
-				return this._PastToolStripMenuItem;
+				return this._PasteToolStripMenuItem;
 			}
 			[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.Synchronized), global::System.Diagnostics.DebuggerNonUserCode()]
 			set
 			{
 				// The paste handler pastes the clipboard contents into the text box.
-				global::System.EventHandler onClickEventHandler = new global::System.EventHandler(this.PastToolStripMenuItem_Click);
-				if (this._PastToolStripMenuItem != null)
+				global::System.EventHandler onClickEventHandler = new global::System.EventHandler(this.PasteToolStripMenuItem_Click);
+				if (this._PasteToolStripMenuItem != null)
 				{
-					this._PastToolStripMenuItem.Click -= onClickEventHandler;
+					this._PasteToolStripMenuItem.Click -= onClickEventHandler;
 				}
-				this._PastToolStripMenuItem = value;
-				if (this._PastToolStripMenuItem != null)
+				this._PasteToolStripMenuItem = value;
+				if (this._PasteToolStripMenuItem != null)
 				{
-					this._PastToolStripMenuItem.Click += onClickEventHandler;
+					this._PasteToolStripMenuItem.Click += onClickEventHandler;
 				}
 			}
 		}

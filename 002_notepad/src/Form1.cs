@@ -44,15 +44,15 @@ namespace notepad
 		private void CopyToolStripMenuItem_Click(object sender, global::System.EventArgs e)
 		{
 			this.rt1.Copy();
-			this.PastToolStripMenuItem.Enabled = true;
+			this.PasteToolStripMenuItem.Enabled = true;
 		}
 
 		private void Form1_Load(object sender, global::System.EventArgs e)
 		{
-			this.PastToolStripMenuItem.Enabled = false;
+			this.PasteToolStripMenuItem.Enabled = false;
 		}
 
-		private void PastToolStripMenuItem_Click(object sender, global::System.EventArgs e)
+		private void PasteToolStripMenuItem_Click(object sender, global::System.EventArgs e)
 		{
 			this.rt1.Paste();
 		}

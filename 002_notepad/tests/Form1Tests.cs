@@ -87,12 +87,12 @@ namespace notepad.tests
 			box.SelectedText = "s";
 			this.form.UndoToolStripMenuItem.PerformClick();
 			Assert.Equal("word", box.Text);
-			Assert.False(this.form.PastToolStripMenuItem.Enabled);
+			Assert.False(this.form.PasteToolStripMenuItem.Enabled);
 			box.SelectAll();
 			this.form.CopyToolStripMenuItem.PerformClick();
-			Assert.True(this.form.PastToolStripMenuItem.Enabled);
+			Assert.True(this.form.PasteToolStripMenuItem.Enabled);
 			box.Select(4, 0);
-			this.form.PastToolStripMenuItem.PerformClick();
+			this.form.PasteToolStripMenuItem.PerformClick();
 			Assert.Equal("wordword", box.Text);
 		}
 
