@@ -59,12 +59,12 @@ namespace notepad
 
 		private void NewToolStripMenuItem_Click(object sender, global::System.EventArgs e)
 		{
-			global::Microsoft.VisualBasic.MsgBoxResult num = global::Microsoft.VisualBasic.Interaction.MsgBox((object)"do you want save", global::Microsoft.VisualBasic.MsgBoxStyle.YesNo, (object)null);
-			if (num == global::Microsoft.VisualBasic.MsgBoxResult.No)
+			global::Microsoft.VisualBasic.MsgBoxResult answer = global::Microsoft.VisualBasic.Interaction.MsgBox("do you want save", global::Microsoft.VisualBasic.MsgBoxStyle.YesNo, null);
+			if (answer == global::Microsoft.VisualBasic.MsgBoxResult.No)
 			{
 				this.rt1.Text = "";
 			}
-			if (num == global::Microsoft.VisualBasic.MsgBoxResult.Yes)
+			if (answer == global::Microsoft.VisualBasic.MsgBoxResult.Yes)
 			{
 				this.rt1.Modified = true;
 				this.SaveAsToolStripMenuItem_Click(sender, e);
@@ -78,7 +78,6 @@ namespace notepad
 		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining | global::System.Runtime.CompilerServices.MethodImplOptions.NoOptimization)]
 		private void OpenToolStripMenuItem_Click(object sender, global::System.EventArgs e)
 		{
-			int[] array = new int[1];
 			string text = "";
 			this.OpenFileDialog1.Filter = "textfiles(*.txt)|*.txt";
 			if (this.OpenFileDialog1.ShowDialog() == global::System.Windows.Forms.DialogResult.OK && global::Microsoft.VisualBasic.CompilerServices.Operators.CompareString(this.OpenFileDialog1.FileName, "", false) != 0)
@@ -94,12 +93,11 @@ namespace notepad
 				}
 				catch (global::System.Exception ex)
 				{
-					global::Microsoft.VisualBasic.Interaction.MsgBox(ex.Message, global::Microsoft.VisualBasic.MsgBoxStyle.OkOnly, (object)null);
+					global::Microsoft.VisualBasic.Interaction.MsgBox(ex.Message, global::Microsoft.VisualBasic.MsgBoxStyle.OkOnly, null);
 				}
 				finally
 				{
-					array[0] = 1;
-					global::Microsoft.VisualBasic.FileSystem.FileClose(array);
+					global::Microsoft.VisualBasic.FileSystem.FileClose(1);
 				}
 			}
 		}
@@ -112,7 +110,6 @@ namespace notepad
 		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.NoInlining | global::System.Runtime.CompilerServices.MethodImplOptions.NoOptimization)]
 		private void SaveAsToolStripMenuItem_Click(object sender, global::System.EventArgs e)
 		{
-			int[] array = new int[1];
 			try
 			{
 				try
@@ -121,19 +118,18 @@ namespace notepad
 					if (this.SaveFileDialog1.ShowDialog() == global::System.Windows.Forms.DialogResult.OK && global::Microsoft.VisualBasic.CompilerServices.Operators.CompareString(this.SaveFileDialog1.FileName, "", false) != 0)
 					{
 						global::Microsoft.VisualBasic.FileSystem.FileOpen(1, this.SaveFileDialog1.FileName, global::Microsoft.VisualBasic.OpenMode.Output, global::Microsoft.VisualBasic.OpenAccess.Default, global::Microsoft.VisualBasic.OpenShare.Default, -1);
-						global::Microsoft.VisualBasic.FileSystem.PrintLine(1, new object[] { this.rt1.Text });
+						global::Microsoft.VisualBasic.FileSystem.PrintLine(1, this.rt1.Text);
 						this.rt1.Modified = false;
 					}
 				}
 				catch (global::System.Exception ex)
 				{
-					global::Microsoft.VisualBasic.Interaction.MsgBox(ex.Message, global::Microsoft.VisualBasic.MsgBoxStyle.OkOnly, (object)null);
+					global::Microsoft.VisualBasic.Interaction.MsgBox(ex.Message, global::Microsoft.VisualBasic.MsgBoxStyle.OkOnly, null);
 				}
 			}
 			finally
 			{
-				array[0] = 1;
-				global::Microsoft.VisualBasic.FileSystem.FileClose(array);
+				global::Microsoft.VisualBasic.FileSystem.FileClose(1);
 			}
 		}
 	}
