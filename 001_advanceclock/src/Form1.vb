@@ -1,5 +1,5 @@
 Public Class Form1
-    Public a As String
+    Public alarmTime As String
     Public op As Integer
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -13,7 +13,7 @@ Public Class Form1
         t1.Text = TimeString
         ' Fires only on an exact match with TimeString ("HH:mm:ss"), so the tick must land in that
         ' second. An unset alarm (Nothing) never matches.
-        If a = TimeString Then
+        If alarmTime = TimeString Then
             ' The relative path is resolved against the current working directory.
             My.Computer.Audio.Play("z.wav")
             b1.Visible = True

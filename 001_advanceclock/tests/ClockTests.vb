@@ -101,7 +101,7 @@ Public Class ClockTests
         Dim before = Later(60)
         Answer(clock.TimerToolStripMenuItem, "1")
         Dim after = Later(60)
-        Assert.Contains(clock.a, {before, after})
+        Assert.Contains(clock.alarmTime, {before, after})
         Assert.Equal("", Global.advance_clock.My.MyProject.Forms.Form3.t3.Text)
     End Sub
 
